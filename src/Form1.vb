@@ -159,7 +159,7 @@ Public Class Form1
     End Sub
 
     Private Sub 說明ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles 說明ToolStripMenuItem.Click
-        MsgBox(("將拼圖調整到正確位置，雖然按按鈕確定。 "))
+        MsgBox("將拼圖調整到正確位置，雖然按按鈕確定。 ")
 
     End Sub
 
